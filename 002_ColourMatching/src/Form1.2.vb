@@ -15,7 +15,7 @@ Partial Public Class Form1
     Public messageShown As Boolean
 
     ''' <summary>
-    ''' Enabled only in the continue branch, and only when a level case actually runs.
+    ''' Enabled when a round starts; in the continue branch only when a level case actually runs.
     ''' </summary>
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label6 As System.Windows.Forms.Label
@@ -823,6 +823,16 @@ Partial Public Class Form1
             GetValues()
             Timer1.Start()
             GetColourRandom()
+        End If
+        ' A round that really started leaves the between-rounds state.
+        If Timer1.Enabled = True Then
+            Panel1.Enabled = True
+            Button9.Enabled = True
+            Button13.Enabled = True
+            Button1.Enabled = False
+            Button8.Enabled = False
+            Button10.Enabled = False
+            ComboBox1.Enabled = False
         End If
     End Sub
 

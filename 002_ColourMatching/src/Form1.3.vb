@@ -86,6 +86,8 @@ Partial Public Class Form1
             ' AddExperienceAndScore credits it instead of it being subtracted from highscore.
             MsgBox("End of game. Final score: " & levels.score)
             AddExperienceAndScore()
+            ' Reset stays locked during a round, and PerformClick does nothing on a disabled button.
+            Button8.Enabled = True
             Button8.PerformClick()
             GetValues()
             Panel1.Enabled = False
@@ -99,6 +101,8 @@ Partial Public Class Form1
             Timer1.Stop()
             MsgBox("End of game. Final score: " & levels.score)
             AddExperienceAndScore()
+            ' Reset stays locked during a round, and PerformClick does nothing on a disabled button.
+            Button8.Enabled = True
             Button8.PerformClick()
             GetValues()
             Panel1.Enabled = False

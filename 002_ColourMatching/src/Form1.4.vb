@@ -228,105 +228,105 @@ Partial Public Class Form1
             ' captions exactly.
             Select Case Label9.Text
                 Case "Reach level 5!"
-                    ' ShowDialog blocks until the gallery is closed, so the tab selected on the
-                    ' next line applies to the next time the gallery is shown.
-                    Achievements.ShowDialog()
+                    ' The tab is selected before ShowDialog, which blocks until the gallery is
+                    ' closed.
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage1
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Reach level 10!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage1
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Reach level 15!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage1
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Reach level 20!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage1
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Beginner's Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage2
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Intermediate's Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage2
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Artisan's Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage2
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Expert's Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage2
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Professional's Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage2
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Master's Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage2
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Death 5!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage3
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Chaos 10!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage3
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Invulnerable 15!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage3
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Conqueror 20!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage3
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Wreckless Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage4
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Violent Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage4
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Destructible Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage4
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Vulnerable Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage4
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Tempest Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage4
+                    Achievements.ShowDialog()
                     DoResize()
 
                 Case "Disastrous Score!"
-                    Achievements.ShowDialog()
                     Achievements.TabControl1.SelectedTab = Achievements.TabPage4
+                    Achievements.ShowDialog()
                     DoResize()
             End Select
         End If
@@ -381,12 +381,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Me.Size = New Point(796, 376)
+        Me.Size = New Point(790, 375)
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         saveinfo.WriteInfo()
-        ' Loading is only offered once a save has been written in this session.
+        ' Loading is offered from the start, so that a game saved in an earlier run can be loaded.
         Button15.Enabled = True
         Button14.BackgroundImage = Nothing
     End Sub
@@ -401,6 +401,7 @@ Partial Public Class Form1
 
         saveinfo.ReadInfo()
         ReadAchievements()
+        GetValues()
 
         Button15.BackgroundImage = Nothing
 

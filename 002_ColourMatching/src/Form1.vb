@@ -368,4 +368,121 @@ Partial Public Class Form1
         End Set
     End Property
 
+    Public timeE As Integer = 45
+    Public timeEnh As Integer = 55
+    Public timeSuper As Integer = 75
+    Public loadExecuted As Boolean
+
+    Public Sub GetValues()
+        Label3.Text = "Level: " & levels.level
+        Label4.Text = "Score: " & levels.score
+        Label6.Text = levels.highscore
+        Label10.Text = "Experience: " & levels.currentExperience & " / " & levels.experience_required
+        ProgressBar1.Maximum = levels.experience_required
+        ProgressBar1.Value = levels.currentExperience
+        Achievements.TextBox1.Text = reservedExperience
+    End Sub
+
+    Public Sub GetColourRandom()
+        Select Case levels.r.Next(0, levels.colours)
+            Case 0
+                Panel9.BackColor = Color.Red
+            Case 1
+                Panel9.BackColor = Color.Green
+            Case 2
+                Panel9.BackColor = Color.Blue
+            Case 3
+                Panel9.BackColor = Color.Orange
+            Case 4
+                Panel9.BackColor = Color.Aqua
+            Case 5
+                Panel9.BackColor = Color.Purple
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' In the continue modes each right answer is worth a fresh value from the current level's
+    ''' range, so that level's level_N routine runs again. The restart modes keep their worth.
+    ''' </summary>
+    Public Sub NextIncrementValue()
+        If ComboBox1.SelectedIndex = 0 Or ComboBox1.SelectedIndex = 2 Then
+            GetType(levels).GetMethod("level_" & levels.level).Invoke(Nothing, Nothing)
+        End If
+    End Sub
+
+    Public Sub StartSuddenDeathTimer()
+        SDTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a colour between Timer1's ticks, which turn the panel black again. Stops once the round
+    ''' is not running or the mode is no sudden-death mode.
+    ''' </summary>
+    Private Sub SDTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Timer1.Enabled = False Or SuddenDeathActivated = False Then
+            SDTimer.Stop()
+        Else
+            GetColourRandom()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Nothing is earned after a mistake. An answer that fills the bar in a running round counts
+    ''' the level it reaches; once the round has stopped, the level has already been raised.
+    ''' </summary>
+    Public Sub CheckAchievement()
+        If mistakeCaused = True Then
+            Exit Sub
+        End If
+        Dim levelReached As Integer = levels.level
+        If Timer1.Enabled = True And ProgressBar1.Value + levels.incrementValue >= ProgressBar1.Maximum Then
+            levelReached = levels.level + 1
+        End If
+        If SuddenDeathActivated = False Then
+            If levelReached >= 5 Then EarnAchievement(ach13_Show, "Reach level 5!")
+            If levelReached >= 10 Then EarnAchievement(ach14_Show, "Reach level 10!")
+            If levelReached >= 15 Then EarnAchievement(ach15_Show, "Reach level 15!")
+            If levelReached >= 20 Then EarnAchievement(ach16_Show, "Reach level 20!")
+            If levels.highscore >= 1000 Then EarnAchievement(ach1_Show, "Beginner's Score!")
+            If levels.highscore >= 5000 Then EarnAchievement(ach2_Show, "Intermediate's Score!")
+            If levels.highscore >= 10000 Then EarnAchievement(ach3_Show, "Artisan's Score!")
+            If levels.highscore >= 25000 Then EarnAchievement(ach4_Show, "Expert's Score!")
+            If levels.highscore >= 50000 Then EarnAchievement(ach5_Show, "Professional's Score!")
+            If levels.highscore >= 100000 Then EarnAchievement(ach6_Show, "Master's Score!")
+        Else
+            If levelReached >= 5 Then EarnAchievement(ach17_Show, "Death 5!")
+            If levelReached >= 10 Then EarnAchievement(ach18_Show, "Chaos 10!")
+            If levelReached >= 15 Then EarnAchievement(ach19_Show, "Invulnerable 15!")
+            If levelReached >= 20 Then EarnAchievement(ach20_Show, "Conqueror 20!")
+            If levels.highscore >= 1000 Then EarnAchievement(ach7_Show, "Wreckless Score!")
+            If levels.highscore >= 5000 Then EarnAchievement(ach8_Show, "Violent Score!")
+            If levels.highscore >= 10000 Then EarnAchievement(ach9_Show, "Destructible Score!")
+            If levels.highscore >= 25000 Then EarnAchievement(ach10_Show, "Vulnerable Score!")
+            If levels.highscore >= 50000 Then EarnAchievement(ach11_Show, "Tempest Score!")
+            If levels.highscore >= 100000 Then EarnAchievement(ach12_Show, "Disastrous Score!")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Marks an achievement not yet earned, shows it in the gallery and, unless banners are off,
+    ''' in the banner; pauses a running game when the gallery asks for it.
+    ''' </summary>
+    Private Sub EarnAchievement(ByRef achShow As Integer, ByVal caption As String)
+        If achShow = 1 Then
+            Exit Sub
+        End If
+        achShow = 1
+        ReadAchievements()
+        If Achievements.RadioButton2.Checked = False Then
+            Label9.Text = caption
+            achievementArea.Cursor = Cursors.Hand
+            If ShowingAchievement = False Then
+                DoResize()
+            End If
+        End If
+        If Achievements.CheckBox2.Checked = True And Timer1.Enabled = True Then
+            Button9.PerformClick()
+        End If
+    End Sub
+
 End Class

@@ -1,0 +1,106 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Plays the game as the program builds it: each Play runs on a thread of its own, so the forms'
+''' default instances (Form1, Achievements, Shop, ...) are new, and answers every dialog that opens
+''' while it runs. Message boxes are closed and their texts kept in Messages.
+''' </summary>
+Friend Module Harness
+
+    Public Messages As New List(Of String)
+
+    ''' <summary>The default instances that the game's own code uses, on this thread.</summary>
+    Public ReadOnly Property Forms() As Colour_Matching.My.MyProject.MyForms
+        Get
+            Return Colour_Matching.My.MyProject.Forms
+        End Get
+    End Property
+    Private answer As Func(Of Form, Boolean)
+
+    Public Sub Play(ByVal body As Action, Optional ByVal dialogs As Func(Of Form, Boolean) = Nothing)
+        Dim failure As Exception = Nothing
+        Dim thread As New Thread(Sub()
+                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     Try
+                                         NewGame()
+                                         answer = dialogs
+                                         AddHandler timer.Tick, AddressOf AnswerDialogs
+                                         timer.Start()
+                                         body()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     Finally
+                                         timer.Dispose()
+                                         For Each form As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+                                             form.Dispose()
+                                         Next
+                                     End Try
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>The game's shared state as a new run of the program holds it.</summary>
+    Private Sub NewGame()
+        Messages.Clear()
+        Form1.levelCap = 20
+        Form1.skillPoint = 0
+        Form1.reservedExperience = 0
+        For n As Integer = 1 To 20
+            GetType(Form1).GetField("ach" & n & "_Show").SetValue(Nothing, 0)
+        Next
+        Shop.pbScoreGain = 0
+        Shop.pbGameExperience = 0
+        Shop.pbScorePercent = 1
+        Shop.pbExperiencePercent = 1
+        Shop.tempTimeReviver = 0
+        Shop.tempEnhTimeReviver = 0
+        Shop.tempSuperTimeReviver = 0
+        CMData.My.Settings.Reset()
+        Forms.Form1.Show()
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each form As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            If form.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form))
+                form.Close()
+            ElseIf form.Modal AndAlso answer IsNot Nothing AndAlso answer(form) Then
+                form.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the form's timers run for the given time.</summary>
+    Public Sub Wait(ByVal milliseconds As Integer)
+        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
+        While Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Function ButtonFor(ByVal colour As Color) As Button
+        For Each button As Button In Forms.Form1.Panel1.Controls
+            If button.BackColor = colour Then Return button
+        Next
+        Return Nothing
+    End Function
+
+    Public Function RightButton() As Button
+        Return ButtonFor(Forms.Form1.Panel9.BackColor)
+    End Function
+
+    Public Function WrongButton() As Button
+        For Each button As Button In Forms.Form1.Panel1.Controls
+            If button.BackColor <> Forms.Form1.Panel9.BackColor Then Return button
+        Next
+        Return Nothing
+    End Function
+
+End Module
