@@ -20,12 +20,12 @@ Friend Module Harness
     End Property
     Private answer As Func(Of Form, Boolean)
 
-    Public Sub Play(ByVal body As Action, Optional ByVal dialogs As Func(Of Form, Boolean) = Nothing)
+    Public Sub Play(ByVal body As Action, Optional ByVal dialogs As Func(Of Form, Boolean) = Nothing, Optional ByVal started As Boolean = True)
         Dim failure As Exception = Nothing
         Dim thread As New Thread(Sub()
                                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                                      Try
-                                         NewGame()
+                                         NewGame(started)
                                          answer = dialogs
                                          AddHandler timer.Tick, AddressOf AnswerDialogs
                                          timer.Start()
@@ -46,8 +46,11 @@ Friend Module Harness
     End Sub
 
     ''' <summary>The game's shared state as a new run of the program holds it.</summary>
-    Private Sub NewGame()
+    Private Sub NewGame(ByVal started As Boolean)
         Messages.Clear()
+        For Each field As FieldInfo In GetType(levels).GetFields()
+            If field.FieldType Is GetType(Integer) Then field.SetValue(Nothing, 0)
+        Next
         Form1.levelCap = 20
         Form1.skillPoint = 0
         Form1.reservedExperience = 0
@@ -62,7 +65,7 @@ Friend Module Harness
         Shop.tempEnhTimeReviver = 0
         Shop.tempSuperTimeReviver = 0
         CMData.My.Settings.Reset()
-        Forms.Form1.Show()
+        If started Then Forms.Form1.Show()
     End Sub
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)

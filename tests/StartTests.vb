@@ -1,13 +1,69 @@
+Imports System.Reflection
+
 Public Class StartTests
 
     <Fact>
-    Public Sub GameOpensInClassicAtLevelOne()
+    Public Sub TheProgramStartsForm1InClassicAtLevelOne()
+        Dim seen As String = ""
+        Play(Sub()
+                 Dim check As New System.Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler check.Tick, Sub()
+                                            check.Stop()
+                                            Dim game = Forms.Form1
+                                            seen = game.Visible & " " & game.ComboBox1.Text & " " & game.Label3.Text & " " & game.Size.ToString()
+                                            game.btnClose.PerformClick()
+                                        End Sub
+                 check.Start()
+                 Dim program As New Colour_Matching.My.MyApplication()
+                 program.Run(New String() {})
+             End Sub, started:=False)
+        Assert.Equal("True Classic Level: 1 {Width=790, Height=375}", seen)
+        Assert.Equal({"Saved."}, Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheModeAsksBeforeResetting()
+        Dim answerYes As Boolean
         Play(Sub()
                  Dim game = Forms.Form1
-                 Assert.Equal("Classic", game.ComboBox1.Text)
+                 levels.level = 4
+                 answerYes = False
+                 game.ComboBox1.SelectedIndex = 2
+                 Assert.Equal(0, game.ComboBox1.SelectedIndex)
+                 Assert.Equal(4, levels.level)
+                 answerYes = True
+                 game.ComboBox1.SelectedIndex = 2
+                 Assert.Equal(2, game.ComboBox1.SelectedIndex)
                  Assert.Equal(1, levels.level)
-                 Assert.Equal("Level: 1", game.Label3.Text)
-                 Assert.Equal(New Size(790, 375), game.Size)
+             End Sub, Function(dialog)
+                          If answerYes Then CType(dialog, reset).OK_Button.PerformClick() Else CType(dialog, reset).Cancel_Button.PerformClick()
+                          Return False
+                      End Function)
+    End Sub
+
+    <Fact>
+    Public Sub TheWindowOpensItsPanelMinimizesAndDragsByItsTitle()
+        Play(Sub()
+                 Dim game = Forms.Form1
+                 game.Button10.PerformClick()
+                 Assert.True(game.Panel3.Visible)
+                 GetType(Form).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game, {EventArgs.Empty})
+                 Assert.False(game.Panel3.Visible)
+
+                 Dim start As Point = game.Location
+                 Cursor.Position = New Point(start.X + 50, start.Y + 10)
+                 GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game.Label14, {New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0)})
+                 Cursor.Position = New Point(start.X + 80, start.Y + 30)
+                 Wait(200)
+                 GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game.Label14, {New MouseEventArgs(MouseButtons.Left, 1, 80, 30, 0)})
+                 Assert.Equal(New Point(start.X + 30, start.Y + 20), game.Location)
+
+                 Dim manager As Process = Process.Start("openbox")
+                 Wait(500)
+                 game.btnMinimize.PerformClick()
+                 Wait(300)
+                 If Not manager.HasExited Then manager.Kill()
+                 Assert.Equal(FormWindowState.Minimized, game.WindowState)
              End Sub)
     End Sub
 

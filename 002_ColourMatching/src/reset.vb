@@ -5,7 +5,9 @@ Public Class reset
 
     Private Sub OK_Button_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' Form1's Button8 is clicked before previousIndex is updated, so the new selection becomes
-        ' the one No restores only after that click has run.
+        ' the one No restores only after that click has run. Mono disables the other forms while a
+        ' dialog is open, and PerformClick skips a button on a disabled form.
+        Form1.Enabled = True
         Form1.Button8.PerformClick()
         Form1.previousIndex = Form1.ComboBox1.SelectedIndex
         Form1.resetEnabled = True

@@ -1,0 +1,43 @@
+Public Class EndlessTests
+
+    Private Shared Function Yes(ByVal dialog As Form) As Boolean
+        If TypeOf dialog Is reset Then CType(dialog, reset).OK_Button.PerformClick()
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub EndlessLevelsUpInPlaceAndEndsWithTheFinalScore()
+        Play(Sub()
+                 Dim game = Forms.Form1
+                 game.ComboBox1.SelectedIndex = 1
+                 game.Button1.PerformClick()
+                 Assert.Equal(40, levels.incrementValue)
+                 For n As Integer = 1 To 4
+                     levels.currentExperience = levels.experience_required - 1
+                     game.GetValues()
+                     RightButton().PerformClick()
+                 Next
+                 Assert.Equal(5, levels.level)
+                 Assert.Equal(4, levels.colours)
+                 Assert.Equal(72, levels.incrementValue)
+                 Assert.Equal(120, Integer.Parse(game.Label7.Text))
+                 Assert.True(game.Timer1.Enabled)
+
+                 RightButton().PerformClick()
+                 Dim score As Integer = levels.score
+                 levels.score = 3000
+                 game.Label7.Text = "1"
+                 Wait(1500)
+                 Assert.Contains("End of game. Final score: 3000", Messages)
+                 Assert.Equal(3, Form1.reservedExperience)
+                 Assert.Equal(1, levels.level)
+                 Assert.Equal(400, levels.experience_required)
+
+                 game.Button1.PerformClick()
+                 Assert.True(game.Panel1.Enabled)
+                 RightButton().PerformClick()
+                 Assert.Equal(40, levels.score)
+             End Sub, AddressOf Yes)
+    End Sub
+
+End Class
