@@ -20,20 +20,26 @@ Friend Module Harness
     End Property
     Private answer As Func(Of Form, Boolean)
 
-    Public Sub Play(ByVal body As Action, Optional ByVal dialogs As Func(Of Form, Boolean) = Nothing, Optional ByVal started As Boolean = True)
+    Public Sub Play(ByVal body As Action, Optional ByVal dialogs As Func(Of Form, Boolean) = Nothing, Optional ByVal started As Boolean = True, Optional ByVal saved As Boolean = False)
         Dim failure As Exception = Nothing
         Dim thread As New Thread(Sub()
-                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     ' Two timers: one answers a dialog, and the other still closes the
+                                     ' message boxes that the answer opens.
+                                     Dim boxes As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     Dim others As New System.Windows.Forms.Timer With {.Interval = 50}
                                      Try
-                                         NewGame(started)
+                                         NewGame(started, saved)
                                          answer = dialogs
-                                         AddHandler timer.Tick, AddressOf AnswerDialogs
-                                         timer.Start()
+                                         AddHandler boxes.Tick, AddressOf CloseMessageBoxes
+                                         AddHandler others.Tick, AddressOf AnswerDialogs
+                                         boxes.Start()
+                                         others.Start()
                                          body()
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
-                                         timer.Dispose()
+                                         boxes.Dispose()
+                                         others.Dispose()
                                          For Each form As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
                                              form.Dispose()
                                          Next
@@ -46,7 +52,7 @@ Friend Module Harness
     End Sub
 
     ''' <summary>The game's shared state as a new run of the program holds it.</summary>
-    Private Sub NewGame(ByVal started As Boolean)
+    Private Sub NewGame(ByVal started As Boolean, ByVal saved As Boolean)
         Messages.Clear()
         For Each field As FieldInfo In GetType(levels).GetFields()
             If field.FieldType Is GetType(Integer) Then field.SetValue(Nothing, 0)
@@ -64,19 +70,37 @@ Friend Module Harness
         Shop.tempTimeReviver = 0
         Shop.tempEnhTimeReviver = 0
         Shop.tempSuperTimeReviver = 0
-        CMData.My.Settings.Reset()
+        If saved Then CMData.My.Settings.Reload() Else CMData.My.Settings.Reset()
         If started Then Forms.Form1.Show()
     End Sub
 
-    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each form As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
             If form.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form))
                 form.Close()
-            ElseIf form.Modal AndAlso answer IsNot Nothing AndAlso answer(form) Then
+            End If
+        Next
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each form As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            If form.Visible AndAlso form.Modal AndAlso form.GetType().Name <> "MessageBoxForm" AndAlso answer IsNot Nothing AndAlso answer(form) Then
                 form.Close()
             End If
         Next
+    End Sub
+
+    ''' <summary>Raises a mouse or click event as Windows Forms does, through the control's OnName.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
+        If e Is Nothing Then e = New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)
+        Dim method As MethodInfo = Nothing
+        Dim type As Type = target.GetType()
+        While method Is Nothing
+            method = type.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            type = type.BaseType
+        End While
+        method.Invoke(target, {e})
     End Sub
 
     ''' <summary>Lets the form's timers run for the given time.</summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class StartTests
 
     <Fact>
@@ -47,15 +45,15 @@ Public Class StartTests
                  Dim game = Forms.Form1
                  game.Button10.PerformClick()
                  Assert.True(game.Panel3.Visible)
-                 GetType(Form).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game, {EventArgs.Empty})
+                 Raise(game, "OnClick", EventArgs.Empty)
                  Assert.False(game.Panel3.Visible)
 
                  Dim start As Point = game.Location
                  Cursor.Position = New Point(start.X + 50, start.Y + 10)
-                 GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game.Label14, {New MouseEventArgs(MouseButtons.Left, 1, 50, 10, 0)})
+                 Raise(game.Label14, "OnMouseDown")
                  Cursor.Position = New Point(start.X + 80, start.Y + 30)
                  Wait(200)
-                 GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(game.Label14, {New MouseEventArgs(MouseButtons.Left, 1, 80, 30, 0)})
+                 Raise(game.Label14, "OnMouseUp")
                  Assert.Equal(New Point(start.X + 30, start.Y + 20), game.Location)
 
                  Dim manager As Process = Process.Start("openbox")
