@@ -3,8 +3,7 @@ Public Class AchievementTests
     Private Shared Sub FinishLevel(ByVal level As Integer)
         levels.level = level
         Forms.Form1.Button1.PerformClick()
-        levels.currentExperience = levels.experience_required - 1
-        Forms.Form1.GetValues()
+        FillBarButOne()
         RightButton().PerformClick()
     End Sub
 
@@ -37,10 +36,7 @@ Public Class AchievementTests
                  Assert.Equal(1, Form1.ach7_Show)
                  Assert.Equal(1, Form1.ach8_Show)
                  Assert.Equal("Violent Score!", game.Label9.Text)
-             End Sub, Function(dialog)
-                          CType(dialog, reset).OK_Button.PerformClick()
-                          Return False
-                      End Function)
+             End Sub, AddressOf Yes)
     End Sub
 
     <Fact>
@@ -50,6 +46,11 @@ Public Class AchievementTests
                  Dim game = Forms.Form1
                  Forms.Achievements.TabControl1.SelectedTab = Forms.Achievements.TabPage4
                  FinishLevel(4)
+                 Raise(game.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(game.LinkLabel2.Links(0)))
+                 Assert.Equal(New Size(790, 375), game.Size)
+                 FinishLevel(9)
+                 Assert.Equal("Reach level 10!", game.Label9.Text)
+                 Assert.Equal(New Size(790, 451), game.Size)
                  Raise(game.achievementArea, "OnClick", EventArgs.Empty)
                  Assert.Equal(New Size(790, 375), game.Size)
                  game.Button10.PerformClick()
@@ -73,8 +74,7 @@ Public Class AchievementTests
                  levels.level = 4
                  game.Button1.PerformClick()
                  WrongButton().PerformClick()
-                 levels.currentExperience = levels.experience_required - 1
-                 game.GetValues()
+                 FillBarButOne()
                  RightButton().PerformClick()
                  Assert.Equal(0, Form1.ach13_Show)
                  Assert.Equal(5, levels.level)

@@ -13,14 +13,14 @@ Public Class ClassicTests
                  Assert.Equal(worth, levels.highscore)
                  Assert.Equal(worth, game.ProgressBar1.Value)
                  Assert.Equal("1 (No Rank)", game.Label13.Text)
+                 Assert.InRange(levels.incrementValue, 20, 59)
 
                  WrongButton().PerformClick()
                  Assert.Equal("59", game.Label7.Text)
                  Assert.True(game.Label8.Visible)
                  Assert.True(game.Label11.Visible)
 
-                 levels.currentExperience = levels.experience_required - 1
-                 game.GetValues()
+                 FillBarButOne()
                  RightButton().PerformClick()
                  Assert.Contains("Congratulations, you reached the next level.", Messages)
                  Assert.Equal(2, levels.level)

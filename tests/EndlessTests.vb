@@ -1,10 +1,5 @@
 Public Class EndlessTests
 
-    Private Shared Function Yes(ByVal dialog As Form) As Boolean
-        If TypeOf dialog Is reset Then CType(dialog, reset).OK_Button.PerformClick()
-        Return False
-    End Function
-
     <Fact>
     Public Sub EndlessLevelsUpInPlaceAndEndsWithTheFinalScore()
         Play(Sub()
@@ -13,8 +8,7 @@ Public Class EndlessTests
                  game.Button1.PerformClick()
                  Assert.Equal(40, levels.incrementValue)
                  For n As Integer = 1 To 4
-                     levels.currentExperience = levels.experience_required - 1
-                     game.GetValues()
+                     FillBarButOne()
                      RightButton().PerformClick()
                  Next
                  Assert.Equal(5, levels.level)
@@ -24,7 +18,7 @@ Public Class EndlessTests
                  Assert.True(game.Timer1.Enabled)
 
                  RightButton().PerformClick()
-                 Dim score As Integer = levels.score
+                 Assert.Equal(72, levels.incrementValue)
                  levels.score = 3000
                  game.Label7.Text = "1"
                  Wait(1500)

@@ -112,6 +112,18 @@ Friend Module Harness
         End While
     End Sub
 
+    ''' <summary>Answers Yes in the reset dialog that a change of mode opens.</summary>
+    Public Function Yes(ByVal dialog As Form) As Boolean
+        CType(dialog, reset).OK_Button.PerformClick()
+        Return False
+    End Function
+
+    ''' <summary>Leaves the experience bar one short of full, so that the next right answer fills it.</summary>
+    Public Sub FillBarButOne()
+        levels.currentExperience = levels.experience_required - 1
+        Forms.Form1.GetValues()
+    End Sub
+
     Public Function ButtonFor(ByVal colour As Color) As Button
         For Each button As Button In Forms.Form1.Panel1.Controls
             If button.BackColor = colour Then Return button

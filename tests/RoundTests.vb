@@ -1,15 +1,5 @@
 Public Class RoundTests
 
-    Private Shared Function Yes(ByVal dialog As Form) As Boolean
-        If TypeOf dialog Is reset Then CType(dialog, reset).OK_Button.PerformClick()
-        Return False
-    End Function
-
-    Private Shared Sub FillBarButOne()
-        levels.currentExperience = levels.experience_required - 1
-        Forms.Form1.GetValues()
-    End Sub
-
     <Fact>
     Public Sub SuddenDeathBlackensThePanelFlashesColoursAndAMistakeCostsATenth()
         Play(Sub()

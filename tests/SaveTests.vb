@@ -18,10 +18,7 @@ Public Class SaveTests
                  game.Button10.PerformClick()
                  game.Button14.PerformClick()
                  game.btnClose.PerformClick()
-             End Sub, Function(dialog)
-                          CType(dialog, reset).OK_Button.PerformClick()
-                          Return False
-                      End Function)
+             End Sub, AddressOf Yes)
         Assert.Equal({"Saved.", "Saved."}, Messages)
 
         Play(Sub()

@@ -282,9 +282,9 @@ Partial Class Form1
         Me.Panel6.BackColor = System.Drawing.Color.LightYellow
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel6.Controls.Add(Me.Label12)
-        Me.Panel6.Location = New System.Drawing.Point(545, 236)
+        Me.Panel6.Location = New System.Drawing.Point(545, 228)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(235, 44)
+        Me.Panel6.Size = New System.Drawing.Size(235, 58)
         Me.Panel6.TabIndex = 2
         Me.Panel6.Visible = False
         '
@@ -293,7 +293,7 @@ Partial Class Form1
         Me.Label12.AutoSize = False
         Me.Label12.Location = New System.Drawing.Point(3, 3)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(227, 36)
+        Me.Label12.Size = New System.Drawing.Size(227, 50)
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "You made a mistake. Mistake Restore and Current Level Restore are in the side panel (Menu)."
         '
