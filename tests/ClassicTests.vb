@@ -15,24 +15,26 @@ Public Class ClassicTests
                  Assert.Equal("1 (No Rank)", game.Label13.Text)
                  Assert.InRange(levels.incrementValue, 20, 59)
 
+                 Dim seconds As Integer = Integer.Parse(game.Label7.Text)
                  WrongButton().PerformClick()
-                 Assert.Equal("59", game.Label7.Text)
+                 Assert.Equal(seconds - 1, Integer.Parse(game.Label7.Text))
                  Assert.True(game.Label8.Visible)
                  Assert.True(game.Label11.Visible)
 
                  FillBarButOne()
+                 Dim high As Integer = levels.highscore
                  RightButton().PerformClick()
                  Assert.Contains("Congratulations, you reached the next level.", Messages)
                  Assert.Equal(2, levels.level)
-                 Assert.Equal(worth + 59, levels.highscore)
+                 Assert.Equal(high + Integer.Parse(game.Label7.Text), levels.highscore)
                  Assert.True(game.Button1.Enabled)
 
                  game.Button1.PerformClick()
                  RightButton().PerformClick()
                  Dim score As Integer = levels.score
-                 Dim high As Integer = levels.highscore
+                 high = levels.highscore
                  game.Label7.Text = "1"
-                 Wait(1500)
+                 Assert.True(WaitFor(Function() Messages.Count = 2))
                  Assert.Contains("You did not complete the level in time, try again next time. Score Penalty: " & score, Messages)
                  Assert.Equal(high - score, levels.highscore)
              End Sub)

@@ -9,19 +9,20 @@ Public Class EndlessTests
                  Assert.Equal(40, levels.incrementValue)
                  For n As Integer = 1 To 4
                      FillBarButOne()
+                     Dim seconds As Integer = Integer.Parse(game.Label7.Text)
                      RightButton().PerformClick()
+                     Assert.Equal(seconds + 15, Integer.Parse(game.Label7.Text))
                  Next
                  Assert.Equal(5, levels.level)
                  Assert.Equal(4, levels.colours)
                  Assert.Equal(72, levels.incrementValue)
-                 Assert.Equal(120, Integer.Parse(game.Label7.Text))
                  Assert.True(game.Timer1.Enabled)
 
                  RightButton().PerformClick()
                  Assert.Equal(72, levels.incrementValue)
                  levels.score = 3000
                  game.Label7.Text = "1"
-                 Wait(1500)
+                 Assert.True(WaitFor(Function() Messages.Count = 1))
                  Assert.Contains("End of game. Final score: 3000", Messages)
                  Assert.Equal(3, Form1.reservedExperience)
                  Assert.Equal(1, levels.level)

@@ -103,14 +103,15 @@ Friend Module Harness
         method.Invoke(target, {e})
     End Sub
 
-    ''' <summary>Lets the form's timers run for the given time.</summary>
-    Public Sub Wait(ByVal milliseconds As Integer)
-        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
-        While Date.Now < until
+    ''' <summary>Lets the form's timers run until the condition holds, for three seconds at the most.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim until As Date = Date.Now.AddSeconds(3)
+        While Not condition() And Date.Now < until
             Application.DoEvents()
             Thread.Sleep(10)
         End While
-    End Sub
+        Return condition()
+    End Function
 
     ''' <summary>Answers Yes in the reset dialog that a change of mode opens.</summary>
     Public Function Yes(ByVal dialog As Form) As Boolean

@@ -7,14 +7,9 @@ Public Class RoundTests
                  game.ComboBox1.SelectedIndex = 2
                  game.Button1.PerformClick()
                  game.intInc = 30
-                 Wait(1100)
-                 Assert.True(game.SDTimer.Enabled)
-                 Dim flashed As Boolean = False
-                 For n As Integer = 1 To 150
-                     Wait(10)
-                     If game.Panel9.BackColor <> Color.Black Then flashed = True : Exit For
-                 Next
-                 Assert.True(flashed)
+                 Assert.True(WaitFor(Function() game.SDTimer.Enabled))
+                 Assert.Equal(Color.Black, game.Panel9.BackColor)
+                 Assert.True(WaitFor(Function() game.Panel9.BackColor <> Color.Black))
 
                  levels.score = 500
                  Dim shown As Color = game.Panel9.BackColor
@@ -23,8 +18,7 @@ Public Class RoundTests
                  Assert.Equal(shown, game.Panel9.BackColor)
 
                  game.Button9.PerformClick()
-                 Wait(800)
-                 Assert.False(game.SDTimer.Enabled)
+                 Assert.True(WaitFor(Function() Not game.SDTimer.Enabled))
              End Sub, AddressOf Yes)
     End Sub
 
@@ -101,11 +95,9 @@ Public Class RoundTests
                  Assert.Equal("0", game.btnTimerReviver.Text)
                  Assert.False(game.btnTimerReviver.Enabled)
                  Assert.Equal("45 CD", game.Label15.Text)
-                 Wait(1100)
-                 Assert.Equal("44 CD", game.Label15.Text)
+                 Assert.True(WaitFor(Function() game.Label15.Text = "44 CD"))
                  game.timeE = 0
-                 Wait(1000)
-                 Assert.True(game.btnTimerReviver.Enabled)
+                 Assert.True(WaitFor(Function() game.btnTimerReviver.Enabled))
                  Assert.Equal("Enabled", game.Label15.Text)
 
                  seconds = Integer.Parse(game.Label7.Text)

@@ -52,16 +52,15 @@ Public Class StartTests
                  Cursor.Position = New Point(start.X + 50, start.Y + 10)
                  Raise(game.Label14, "OnMouseDown")
                  Cursor.Position = New Point(start.X + 80, start.Y + 30)
-                 Wait(200)
+                 Assert.True(WaitFor(Function() game.Location = New Point(start.X + 30, start.Y + 20)))
                  Raise(game.Label14, "OnMouseUp")
-                 Assert.Equal(New Point(start.X + 30, start.Y + 20), game.Location)
 
                  Dim manager As Process = Process.Start("openbox")
-                 Wait(500)
+                 Threading.Thread.Sleep(500)
                  game.btnMinimize.PerformClick()
-                 Wait(300)
+                 Dim minimized As Boolean = WaitFor(Function() game.WindowState = FormWindowState.Minimized)
                  If Not manager.HasExited Then manager.Kill()
-                 Assert.Equal(FormWindowState.Minimized, game.WindowState)
+                 Assert.True(minimized)
              End Sub)
     End Sub
 
