@@ -78,6 +78,10 @@ Public Class AchievementTests
                  RightButton().PerformClick()
                  Assert.Equal(0, Form1.ach13_Show)
                  Assert.Equal(5, levels.level)
+                 Raise(game.Button8, "OnMouseHover", EventArgs.Empty)
+                 Assert.True(game.Panel6.Visible)
+                 Raise(game.Button8, "OnMouseLeave", EventArgs.Empty)
+                 Assert.False(game.Panel6.Visible)
 
                  game.Button10.PerformClick()
                  game.btnRestoreAch1.PerformClick()
@@ -120,6 +124,25 @@ Public Class AchievementTests
                           Return True
                       End Function)
         Assert.True(enabled)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoBannerAndPauseAnEarnedAchievementOnlyPausesTheGame()
+        Play(Sub()
+                 Dim game = Forms.Form1
+                 Forms.Achievements.RadioButton2.Checked = True
+                 Forms.Achievements.CheckBox2.Checked = True
+                 game.ComboBox1.SelectedIndex = 1
+                 game.Button1.PerformClick()
+                 levels.level = 4
+                 FillBarButOne()
+                 RightButton().PerformClick()
+                 Assert.Equal(1, Form1.ach13_Show)
+                 Assert.Equal(New Size(790, 375), game.Size)
+                 Assert.Equal("", game.Label9.Text)
+                 Assert.Equal("Resume", game.Button9.Text)
+                 Assert.False(game.Timer1.Enabled)
+             End Sub, AddressOf Yes)
     End Sub
 
 End Class

@@ -86,7 +86,8 @@ Partial Public Class Form1
             ' AddExperienceAndScore credits it instead of it being subtracted from highscore.
             MsgBox("End of game. Final score: " & levels.score)
             AddExperienceAndScore()
-            ' Reset is locked during a round and after its own click; PerformClick skips a disabled button.
+            ' Reset is locked during a round and after its own click, and PerformClick skips a
+            ' disabled button.
             Button8.Enabled = True
             Button8.PerformClick()
             GetValues()
@@ -101,7 +102,8 @@ Partial Public Class Form1
             Timer1.Stop()
             MsgBox("End of game. Final score: " & levels.score)
             AddExperienceAndScore()
-            ' Reset is locked during a round and after its own click; PerformClick skips a disabled button.
+            ' Reset is locked during a round and after its own click, and PerformClick skips a
+            ' disabled button.
             Button8.Enabled = True
             Button8.PerformClick()
             GetValues()
