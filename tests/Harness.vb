@@ -125,15 +125,11 @@ Friend Module Harness
         Forms.Form1.GetValues()
     End Sub
 
-    Public Function ButtonFor(ByVal colour As Color) As Button
+    Public Function RightButton() As Button
         For Each button As Button In Forms.Form1.Panel1.Controls
-            If button.BackColor = colour Then Return button
+            If button.BackColor = Forms.Form1.Panel9.BackColor Then Return button
         Next
         Return Nothing
-    End Function
-
-    Public Function RightButton() As Button
-        Return ButtonFor(Forms.Form1.Panel9.BackColor)
     End Function
 
     Public Function WrongButton() As Button

@@ -34,7 +34,8 @@ Public Class StartTests
                  Assert.Equal(2, game.ComboBox1.SelectedIndex)
                  Assert.Equal(1, levels.level)
              End Sub, Function(dialog)
-                          If answerYes Then CType(dialog, reset).OK_Button.PerformClick() Else CType(dialog, reset).Cancel_Button.PerformClick()
+                          If answerYes Then Return Yes(dialog)
+                          CType(dialog, reset).Cancel_Button.PerformClick()
                           Return False
                       End Function)
     End Sub
