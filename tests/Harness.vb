@@ -113,6 +113,16 @@ Friend Module Harness
         Return condition()
     End Function
 
+    ''' <summary>Plays a run that sets the game up, then saves it from the side panel.</summary>
+    Public Sub SaveGame(ByVal setUp As Action)
+        Play(Sub()
+                 setUp()
+                 Forms.Form1.GetValues()
+                 Forms.Form1.Button10.PerformClick()
+                 Forms.Form1.Button14.PerformClick()
+             End Sub)
+    End Sub
+
     ''' <summary>Answers Yes in the reset dialog that a change of mode opens.</summary>
     Public Function Yes(ByVal dialog As Form) As Boolean
         CType(dialog, reset).OK_Button.PerformClick()

@@ -54,6 +54,19 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub ASavedLevelAtTheCapLoadsAsTheLastLevelBelowIt()
+        SaveGame(Sub() levels.level = 20)
+        Play(Sub()
+                 Dim game = Forms.Form1
+                 game.Button10.PerformClick()
+                 game.Button15.PerformClick()
+                 Assert.Equal("Level: 19", game.Label3.Text)
+                 game.Button1.PerformClick()
+                 Assert.True(game.Timer1.Enabled)
+             End Sub, saved:=True)
+    End Sub
+
+    <Fact>
     Public Sub BackupAndRestoreCopyTheInstalledData()
         Dim installed As String = Path.Combine(FileIO.SpecialDirectories.ProgramFiles, "BelroLio", "Colour Matching")
         Dim backup As String = Path.Combine(FileIO.SpecialDirectories.MyDocuments, "BelroLio", "Colour Matching", "CMData.DLL")

@@ -65,4 +65,25 @@ Public Class ShopTests
         Assert.Equal({True, True, False, True, False}, states)
     End Sub
 
+    <Fact>
+    Public Sub ALoadedCapUpgradeOffersTheNextOne()
+        Dim states As New List(Of Boolean)
+        SaveGame(Sub()
+                     Form1.levelCap = 30
+                     Form1.reservedExperience = 4000
+                 End Sub)
+        Play(Sub()
+                 Dim game = Forms.Form1
+                 game.Button10.PerformClick()
+                 game.Button15.PerformClick()
+                 game.Button16.PerformClick()
+             End Sub, Function(dialog)
+                          Dim shop As Shop = dialog
+                          states.Add(shop.Button4.Text = "Purchased")
+                          states.Add(shop.Button8.Enabled)
+                          Return True
+                      End Function, saved:=True)
+        Assert.Equal({True, True}, states)
+    End Sub
+
 End Class

@@ -129,8 +129,8 @@ Partial Public Class Form1
 
         ElseIf (Form1.skillPoint >= 3250) Then
             trainAchieved = rng.Next(0, 12)
-            ' From 3250 up, the roll has 12 outcomes and two of them add a point.
-            If (trainAchieved >= 10) Then
+            ' From 3250 up, the roll has 12 outcomes and one of them adds a point.
+            If (trainAchieved >= 11) Then
                 Form1.skillPoint += 1
             End If
             Label13.Text = Form1.skillPoint & " (Eminent)"

@@ -445,55 +445,6 @@ Public Class Shop
             Button4.Enabled = False
         End If
 
-        ' Each cap upgrade needs the one before it to read "Purchased". That text is written by
-        ' the levelCap block at the end of this method, or by a purchase click. So these checks
-        ' see the text left by an earlier call, and on the first call from Shop_Load every cap
-        ' button still holds its designer text.
-        If Form1.reservedExperience >= 4000 And Button4.Text = "Purchased" Then
-            Button8.Enabled = True
-        Else
-            Button8.Enabled = False
-        End If
-
-        ' Cap prices rise by 1500 per step: step k costs 2500 + 1500 × (k - 1), so the eighth
-        ' step, Button14, costs 13000. Each threshold must equal the deduction in that button's
-        ' Click handler.
-        If Form1.reservedExperience >= 5500 And Button8.Text = "Purchased" Then
-            Button9.Enabled = True
-        Else
-            Button9.Enabled = False
-        End If
-
-        If Form1.reservedExperience >= 7000 And Button9.Text = "Purchased" Then
-            Button10.Enabled = True
-        Else
-            Button10.Enabled = False
-        End If
-
-        If Form1.reservedExperience >= 8500 And Button10.Text = "Purchased" Then
-            Button11.Enabled = True
-        Else
-            Button11.Enabled = False
-        End If
-
-        If Form1.reservedExperience >= 10000 And Button11.Text = "Purchased" Then
-            Button12.Enabled = True
-        Else
-            Button12.Enabled = False
-        End If
-
-        If Form1.reservedExperience >= 11500 And Button12.Text = "Purchased" Then
-            Button13.Enabled = True
-        Else
-            Button13.Enabled = False
-        End If
-
-        If Form1.reservedExperience >= 13000 And Button13.Text = "Purchased" Then
-            Button14.Enabled = True
-        Else
-            Button14.Enabled = False
-        End If
-
         ' Rebuilds the purchased marks from the current cap. 30 counts as the first upgrade bought
         ' and 100 as all eight; each step of 10 marks one more button. A cap that is not one of
         ' these values marks nothing, and no branch ever sets a button back to "Purchase".
@@ -541,6 +492,53 @@ Public Class Shop
             Button12.Text = "Purchased"
             Button13.Text = "Purchased"
             Button14.Text = "Purchased"
+        End If
+
+        ' Each cap upgrade needs the one before it to read "Purchased". That text is written by
+        ' the levelCap block above, or by a purchase click.
+        If Form1.reservedExperience >= 4000 And Button4.Text = "Purchased" Then
+            Button8.Enabled = True
+        Else
+            Button8.Enabled = False
+        End If
+
+        ' Cap prices rise by 1500 per step: step k costs 2500 + 1500 × (k - 1), so the eighth
+        ' step, Button14, costs 13000. Each threshold must equal the deduction in that button's
+        ' Click handler.
+        If Form1.reservedExperience >= 5500 And Button8.Text = "Purchased" Then
+            Button9.Enabled = True
+        Else
+            Button9.Enabled = False
+        End If
+
+        If Form1.reservedExperience >= 7000 And Button9.Text = "Purchased" Then
+            Button10.Enabled = True
+        Else
+            Button10.Enabled = False
+        End If
+
+        If Form1.reservedExperience >= 8500 And Button10.Text = "Purchased" Then
+            Button11.Enabled = True
+        Else
+            Button11.Enabled = False
+        End If
+
+        If Form1.reservedExperience >= 10000 And Button11.Text = "Purchased" Then
+            Button12.Enabled = True
+        Else
+            Button12.Enabled = False
+        End If
+
+        If Form1.reservedExperience >= 11500 And Button12.Text = "Purchased" Then
+            Button13.Enabled = True
+        Else
+            Button13.Enabled = False
+        End If
+
+        If Form1.reservedExperience >= 13000 And Button13.Text = "Purchased" Then
+            Button14.Enabled = True
+        Else
+            Button14.Enabled = False
         End If
     End Sub
 
@@ -899,6 +897,7 @@ Public Class Shop
     End Sub
 
     Private Sub Button7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.MouseLeave
+        Button7.Text = "Purchase"
         Button7.BackgroundImage = Nothing
     End Sub
 

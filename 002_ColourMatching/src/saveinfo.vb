@@ -128,10 +128,10 @@ Public Class saveinfo
 
         Form1.levelCap = CMData.Properties.Setting12
 
-        ' levelCap is loaded before this check. With levelCap 10, a level of 12 becomes 12 - 11 =
-        ' 1.
+        ' levelCap is loaded before this check. A level at or above the cap, which the restart
+        ' modes can reach, becomes the last level below it: with levelCap 20, 20 becomes 19.
         If levels.level >= Form1.levelCap Then
-            levels.level -= Form1.levelCap + 1
+            levels.level = Form1.levelCap - 1
         End If
 
         Form1.mistakeCaused = CMData.Properties.Setting13
