@@ -110,8 +110,8 @@ Partial Public Class Form1
                 End If
             Else
                 'Calculate score percentage.
-                levels.score = CInt(levels.score + (levels.incrementValue * Shop.pbScorePercent))
-                levels.highscore = CInt(levels.highscore + (levels.incrementValue * Shop.pbScorePercent))
+                levels.score = levels.score + (levels.incrementValue * Shop.pbScorePercent)
+                levels.highscore = levels.highscore + (levels.incrementValue * Shop.pbScorePercent)
                 levels.currentExperience += levels.incrementValue
                 GetValues()
                 GetColourRandom()
@@ -381,7 +381,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Me.Size = New Point(790, 375)
+        Me.Size = New Size(790, 375)
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click

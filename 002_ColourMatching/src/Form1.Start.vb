@@ -43,10 +43,9 @@ Partial Public Class Form1
             Label11.Visible = False
         End If
         ' Only the exact size 790 x 451 is changed, to 790 x 375: the width stays the same and the
-        ' height drops by 76. Any other size, even one pixel off, is left alone. Size is cast to
-        ' Point only to read its width as X and its height as Y.
-        If CType(Me.Size, Point).X = 790 And CType(Me.Size, Point).Y = 451 Then
-            Me.Size = New Point(790, 375)
+        ' height drops by 76. Any other size, even one pixel off, is left alone.
+        If Me.Width = 790 And Me.Height = 451 Then
+            Me.Size = New Size(790, 375)
         End If
         ' Both continue modes share this branch, so they behave the same here. Any difference
         ' between them lies outside this method.

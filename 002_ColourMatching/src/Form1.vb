@@ -348,17 +348,17 @@ Partial Public Class Form1
     ''' exactly 790 wide at one of those heights is left unchanged.
     ''' </summary>
     Public Sub DoResize()
-        If (CType(Me.Size, Point).X = 790 And CType(Me.Size, Point).Y = 375) Then
-            Me.Size = CType(New Point(790, 451), Size)
-        ElseIf (CType(Me.Size, Point).X = 790 And CType(Me.Size, Point).Y = 451) Then
-            Me.Size = CType(New Point(790, 375), Size)
+        If (Me.Width = 790 And Me.Height = 375) Then
+            Me.Size = New Size(790, 451)
+        ElseIf (Me.Width = 790 And Me.Height = 451) Then
+            Me.Size = New Size(790, 375)
         End If
     End Sub
     Public Property ShowingAchievement As Boolean
         Get
             ' This is true only at exactly 790 by 451, the taller layout that DoResize switches
             ' to. Assigning this property changes nothing.
-            If (CType(Me.Size, Point).X = 790 And CType(Me.Size, Point).Y = 451) Then
+            If (Me.Width = 790 And Me.Height = 451) Then
                 Return True
             Else
                 Return False
