@@ -4,8 +4,6 @@
 ''' </summary>
 Public Class saveinfo
 
-    Public Shared tempString As String
-
     Public Shared Sub WriteInfo()
         ' Slot numbers do not follow control numbers: Setting1 holds RadioButton3 and Setting2
         ' holds RadioButton1.
@@ -115,10 +113,6 @@ Public Class saveinfo
 
         ' Called only after both Shop values are assigned, so it sees the loaded values.
         Shop.SetToolTipText()
-
-        Dim tempString As String = Convert.ToString(CMData.Properties.Setting10)
-
-        Dim tempsum As Integer = Integer.Parse(tempString)
 
         levels.level = CMData.Properties.Setting10
 
